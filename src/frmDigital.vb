@@ -121,9 +121,9 @@ Public Class frmDigital
                 Else
                     cbOutput(n).Image = My.Resources.DiodeGn
                 End If
-
-                K8055d.WriteAllDigital(OutputValue)
             Next
+
+            K8055d.WriteAllDigital(OutputValue)
 
         End If
 
