@@ -1,5 +1,3 @@
-Imports MdiApp
-
 <TestFixture>
 Public Class GlobalTests
 
