@@ -70,13 +70,12 @@ Public Class clsGlobal
             Dim rndValue As Integer
             Randomize()
             Randomize()
-            ' Rnd is in [0, 1) and CInt rounds to nearest, so the value can reach max + 1; for min
-            ' 1, max 6, a draw of 0.95 gives 6.7, which becomes 7 and is retried.
-            rndValue = CInt(min + (max - min + 1) * Rnd)
+            ' Rnd is in [0, 1) and Int rounds down, so each value from min to max is equally likely.
+            rndValue = CInt(Int(min + (max - min + 1) * Rnd))
             Do While rndValue < min OrElse _
                      rndValue > max
                 Randomize()
-                rndValue = CInt(min + (max - min + 1) * Rnd)
+                rndValue = CInt(Int(min + (max - min + 1) * Rnd))
             Loop
             Return rndValue
         Catch ex As Exception

@@ -59,9 +59,16 @@ Public Class GlobalTests
     <Test>
     Public Sub GetRandomStaysWithinItsBounds()
         Dim start As Integer = Environment.TickCount
+        Dim draws As Integer = 0
+        Dim ones As Integer = 0
         Do While Environment.TickCount - start < 300
-            Assert.That(clsGlobal.GetRandom(1, 6), [Is].InRange(1, 6))
+            Dim value As Integer = clsGlobal.GetRandom(1, 6)
+            Assert.That(value, [Is].InRange(1, 6))
+            draws += 1
+            If value = 1 Then ones += 1
         Loop
+        'Der kleinste Wert kommt so oft wie jeder andere, in einem Sechstel der Ziehungen
+        Assert.That(ones / draws, [Is].InRange(0.14, 0.19))
     End Sub
 
     <Test>
