@@ -24,7 +24,6 @@ Public Class frmTemp
 
     Private Sub ReadLogFile()
         Dim Path As String
-        Dim i As Integer
         Dim MeinStream As FileStream
 
         Try
@@ -39,7 +38,6 @@ Public Class frmTemp
             ' Daten in ListBox einlesen
             While Not MeinStreamreader.Peek() = -1
                 lbLogFile.Items.Add(MeinStreamreader.ReadLine())
-                i += 1
             End While
 
             ' File schliessen 
@@ -52,7 +50,7 @@ Public Class frmTemp
     End Sub
 
 
-    Private Sub btnReadLogFile_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReadLogFile.Click
+    Private Sub btnReadLogFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReadLogFile.Click
         ReadLogFile()
     End Sub
 
