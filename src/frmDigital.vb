@@ -35,7 +35,7 @@ Public Class frmDigital
             gbOutputs.Controls.Add(cbOutput(n)) 'Die Checkboxen werden in der Groupbox (gbOutputs) hinzugefügt
             ' Click, not CheckedChanged, so setting Checked from code in the test or clear/set-all
             ' paths does not write the outputs again.
-            AddHandler cbOutput(n).Click, AddressOf gbOutputs_CheckedChanged
+            AddHandler cbOutput(n).Click, AddressOf cbOutput_Click
         Next
 
     End Sub
@@ -109,7 +109,7 @@ Public Class frmDigital
         End If
     End Sub
 
-    Private Sub gbOutputs_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbOutput_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim OutputValue As Integer
         OutputValue = 0
 
