@@ -29,7 +29,7 @@ Public Class frmDigital
             ' Each box carries its bit weight, output 1 = 1 up to output 8 = 128, so summing the
             ' checked weights gives the output byte; outputs 1 and 3 checked give 1 + 4 = 5.
             cbOutput(n).Tag = 2 ^ (n - 1)
-            cbOutput(n).Image = My.Resources.DiodeGn 'diese Ressource muss im Projekt hinzugefügt werden!
+            cbOutput(n).Image = My.Resources.DiodeGn
             cbOutput(n).ImageAlign = ContentAlignment.MiddleRight
             cbOutput(n).Location = New Point(15, 24 * n - 10)
             gbOutputs.Controls.Add(cbOutput(n)) 'Die Checkboxen werden in der Groupbox (gbOutputs) hinzugefügt
@@ -59,14 +59,14 @@ Public Class frmDigital
             K8055d.ClearDigitalChannel(n)
             If n > 0 And n <= 9 Then
                 cbOutput(n).Checked = False
-                cbOutput(n).Image = My.Resources.DiodeGn 'diese Ressource muss im Projekt hinzugefügt werden!
+                cbOutput(n).Image = My.Resources.DiodeGn
             End If
             n = n + 1
             ' Wraps after output 8 so the test cycles through channels 1 to 8.
             If n = 9 Then n = 1
             K8055d.SetDigitalChannel(n)
             cbOutput(n).Checked = True
-            cbOutput(n).Image = My.Resources.DiodeRed 'diese Ressource muss im Projekt hinzugefügt werden!
+            cbOutput(n).Image = My.Resources.DiodeRed
         End If
 
     End Sub
@@ -85,7 +85,7 @@ Public Class frmDigital
         If clsInitStart.CardSelected = True Then
             For n As Integer = 1 To 8
                 cbOutput(n).Checked = True
-                cbOutput(n).Image = My.Resources.DiodeRed 'diese Ressource muss im Projekt hinzugefügt werden!
+                cbOutput(n).Image = My.Resources.DiodeRed
             Next
             K8055d.SetAllDigital()
         End If
@@ -175,7 +175,7 @@ Public Class frmDigital
         If clsInitStart.CardSelected = True Then
             For n As Integer = 1 To 8
                 cbOutput(n).Checked = False
-                cbOutput(n).Image = My.Resources.DiodeGn 'diese Ressource muss im Projekt hinzugefügt werden!
+                cbOutput(n).Image = My.Resources.DiodeGn
             Next
             K8055d.ClearAllDigital()
         End If
