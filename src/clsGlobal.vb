@@ -48,12 +48,12 @@ Public Class clsGlobal
     End Function
 
     Public Shared Function FormularOffen(ByVal mform As String) As Boolean
-        Dim strIndex As Int32 = -1
+        Dim index As Int32 = -1
 
         ' The lookup is an exact string match; sorting reorders the shared list in place.
         FormArray.Sort()
-        strIndex = FormArray.IndexOf(mform)
-        If Not strIndex = -1 Then
+        index = FormArray.IndexOf(mform)
+        If Not index = -1 Then
             Return (True)
         End If
 
@@ -106,11 +106,11 @@ Public Class clsGlobal
         Return intValue
     End Function
 
-    Public Shared Function GB(ByVal value As Double) As Double
+    Public Shared Function Deg2Rad(ByVal value As Double) As Double
         Return (value * Math.PI) / 180.0
     End Function
 
-    Public Shared Function BG(ByVal value As Double) As Double
+    Public Shared Function Rad2Deg(ByVal value As Double) As Double
         Return (value * 180.0) / Math.PI
     End Function
 
@@ -248,14 +248,14 @@ Public Class clsGlobal
 
     Public Shared Sub LogFile(ByVal Message As String)
         ' The current directory can change at run time, so the log may land elsewhere.
-        Dim CurrentDirectory As String = System.Environment.CurrentDirectory
+        Dim LogFilePath As String = System.Environment.CurrentDirectory
 
-        CurrentDirectory += "\LogFile.txt"
+        LogFilePath += "\LogFile.txt"
         'Format Date & Message
         Message = Date.Now & vbTab & Message
-        If Not System.IO.File.Exists(CurrentDirectory) Then
+        If Not System.IO.File.Exists(LogFilePath) Then
             'Create New File & Open It
-            Dim fsSave As New System.IO.FileStream(CurrentDirectory, IO.FileMode.Create)
+            Dim fsSave As New System.IO.FileStream(LogFilePath, IO.FileMode.Create)
             Dim objSave As New System.IO.StreamWriter(fsSave)
             'Write To File
             objSave.WriteLine(Message)
@@ -263,7 +263,7 @@ Public Class clsGlobal
             objSave.Close()
         Else
             'Open Text File
-            Dim fsSave As New System.IO.FileStream(CurrentDirectory, IO.FileMode.Append)
+            Dim fsSave As New System.IO.FileStream(LogFilePath, IO.FileMode.Append)
             Dim objSave As New System.IO.StreamWriter(fsSave)
             'Write To File
             objSave.WriteLine(Message)
