@@ -101,9 +101,7 @@ Public Class clsGlobal
     End Function
 
     Public Shared Function Dbl2Int(ByVal value As Double) As Integer
-        Dim intValue As Integer = CInt(RoundCommercial(value, 0))
-
-        Return intValue
+        Return CInt(RoundCommercial(value, 0))
     End Function
 
     Public Shared Function Deg2Rad(ByVal value As Double) As Double
@@ -187,7 +185,6 @@ Public Class clsGlobal
             ' "AB" gives 65 + 66 = 131; an empty string returns 0.
             CheckSum = CheckSum Mod 256
             Result = CheckSum
-        Else
         End If
 
         Return Result
@@ -199,7 +196,7 @@ Public Class clsGlobal
         Dim i As Integer
 
         Try
-            addresslist = Dns.GetHostEntry(SystemInformation.ComputerName.ToString).AddressList
+            addresslist = Dns.GetHostEntry(SystemInformation.ComputerName).AddressList
             If addresslist.Length > 0 Then
                 For i = 0 To addresslist.Length - 1
                     ipa = CType(addresslist.GetValue(i), IPAddress)
